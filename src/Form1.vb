@@ -65,7 +65,7 @@ Public Class Form1
                 Filename1 = System.IO.Path.GetFileNameWithoutExtension(Filename1)
                 Dim strFilepass As String = fi.FullName  '完全パスの取得
                 Dim dt As DateTime = System.IO.File.GetLastWriteTime(strFilepass) '更新日の取得
-                Dim strFileAdd = strFilepass.Replace(fi.ToString(), "")
+                Dim strFileAdd = strFilepass.Replace(fi.Name, "")
                 Dim streditor As String = strFileAdd & "00000001"  'Macinの最後に00000001を追加
                 com.macin = streditor
                 Dim strmacin As String = com.macin

@@ -1,8 +1,5 @@
 Imports System.IO
 Public Class ComboBoxselect
-    '顧客フォルダーの格納元のパス
-    Const SER_FLDR As String = "C:\QUASAVIA-Parts\SOLLEVIK\AppendingFile"
-
     '選択された顧客名（Form1の検索とダブルクリックが新しいインスタンスから読むので共有）
     Public Shared com As String
 
@@ -12,7 +9,7 @@ Public Class ComboBoxselect
     '顧客名の一覧（格納元のフォルダー名）
     Public ReadOnly Property comdata As String()
         Get
-            Return (From d In New DirectoryInfo(SER_FLDR).GetDirectories() Order By d.Name Select d.Name).ToArray()
+            Return (From d In New DirectoryInfo(Form1.SER_FLDR).GetDirectories() Order By d.Name Select d.Name).ToArray()
         End Get
     End Property
 End Class

@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class Form1
     'フォルダーの格納元のパスを定数フィールドで定義
-    Const SER_FLDR As String = "C:\QUASAVIA-Parts\SOLLEVIK\AppendingFile"
+    Friend Const SER_FLDR As String = "C:\QUASAVIA-Parts\SOLLEVIK\AppendingFile"
 
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -72,6 +72,7 @@ Public Class Form1
 
 
                 item = New ListViewItem(Filename1, 0)
+                item.Tag = strFilepass  'ダブルクリックで開く完全パス
                 ' The escaped slashes keep "/" whatever the culture's date separator is.
                 item.SubItems.Add(dt.ToString("yyyy\/MM\/dd"))
                 item.SubItems.Add(strmacin)
@@ -111,8 +112,8 @@ Public Class Form1
         Dim itms2 As String
         itms2 = ListView1.SelectedItems(0).Text
 
-        ' Opens only a file named after the item inside a folder of the same name.
-        System.Diagnostics.Process.Start("C:\QUASAVIA-Parts\SOLLEVIK\AppendingFile\" & com.com & "\" & itms2 & "\" & itms2 & ".jpg")
+        ' Opens the file that the search found, in whichever subfolder it lies.
+        System.Diagnostics.Process.Start(CStr(ListView1.SelectedItems(0).Tag))
 
 
 

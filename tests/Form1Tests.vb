@@ -88,6 +88,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub DoubleClickOpensTheDrawingThatWasFound()
+        Dim list = Find(Of ListView)("ListView1")
+        Find(Of TextBox)("TextBox1").Text = "A100-03"
+        list.Items(0).Selected = True
+        ' Mono can't open a document (see NOTES.md): it answers "Access denied" for a file that is there, and
+        ' ERROR_FILE_NOT_FOUND (2) for a path that isn't. The drawing lies in OLD/A100-03/.
+        Dim e = Assert.Throws(Of TargetInvocationException)(
+            Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(list, {EventArgs.Empty}))
+        Assert.Equal(5, CType(e.InnerException, ComponentModel.Win32Exception).NativeErrorCode)
+    End Sub
+
+    <Fact>
     Public Sub FullWidthCharactersAreRefusedAndTheNumberEmptied()
         Dim box = Find(Of TextBox)("TextBox1")
         Assert.Equal("全角文字は入力できません。", MessageOf(Sub() box.Text = "A1あ"))

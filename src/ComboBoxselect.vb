@@ -1,6 +1,6 @@
 Imports System.IO
 Public Class ComboBoxselect
-    '選択された顧客名（Form1の検索とダブルクリックが新しいインスタンスから読むので共有）
+    '選択された顧客名（Form1の検索が新しいインスタンスから読むので共有）
     Public Shared com As String
 
     '機種（フォルダーの後に00000001）

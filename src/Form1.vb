@@ -60,7 +60,6 @@ Public Class Form1
             For Each fi As FileInfo In fls
 
 
-                Dim strfile As String = "\" & str & ".jpg"
                 Dim Filename1 As String = fi.ToString()
                 Filename1 = System.IO.Path.GetFileNameWithoutExtension(Filename1)
                 Dim strFilepass As String = fi.FullName  '完全パスの取得
@@ -97,21 +96,12 @@ Public Class Form1
         ListView1.Items.Clear()
 
         Dim cobo As New ComboBoxselect
-        Dim a As String
-        Dim itms1 As String
-        itms1 = ComboBox1.SelectedItem
-        cobo.com = itms1
-        a = cobo.com
+        cobo.com = ComboBox1.SelectedItem
         TextBox1.Focus()
 
     End Sub
 
     Private Sub ListView1_DoubleClick(sender As Object, e As EventArgs) Handles ListView1.DoubleClick
-        Dim com As New ComboBoxselect
-
-        Dim itms2 As String
-        itms2 = ListView1.SelectedItems(0).Text
-
         ' Opens the file that the search found, in whichever subfolder it lies.
         System.Diagnostics.Process.Start(CStr(ListView1.SelectedItems(0).Tag))
 

@@ -3,9 +3,6 @@ Public Class ComboBoxselect
     '選択された顧客名（Form1の検索が新しいインスタンスから読むので共有）
     Public Shared com As String
 
-    '機種（フォルダーの後に00000001）
-    Public macin As String
-
     '顧客名の一覧（格納元のフォルダー名）
     Public ReadOnly Property comdata As String()
         Get

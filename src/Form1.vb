@@ -66,15 +66,13 @@ Public Class Form1
                 Dim dt As DateTime = System.IO.File.GetLastWriteTime(strFilepass) '更新日の取得
                 Dim strFileAdd = strFilepass.Replace(fi.Name, "")
                 Dim streditor As String = strFileAdd & "00000001"  'Macinの最後に00000001を追加
-                com.macin = streditor
-                Dim strmacin As String = com.macin
 
 
                 item = New ListViewItem(Filename1, 0)
                 item.Tag = strFilepass  'ダブルクリックで開く完全パス
                 ' The escaped slashes keep "/" whatever the culture's date separator is.
                 item.SubItems.Add(dt.ToString("yyyy\/MM\/dd"))
-                item.SubItems.Add(strmacin)
+                item.SubItems.Add(streditor)
 
                 'ListViewにアイテムの追加
                 ListView1.Items.Add(item)

@@ -1,6 +1,6 @@
 Imports System.IO
 Public Class ComboBoxselect
-    '選択された顧客名（Form1の検索が新しいインスタンスから読むので共有）
+    '選択された顧客名（Form1で選び、検索で読む）
     Public Shared com As String
 
     '顧客名の一覧（格納元のフォルダー名）

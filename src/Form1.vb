@@ -40,9 +40,7 @@ Public Class Form1
             Exit Sub
         Else
 
-            Dim com As New ComboBoxselect
-
-            Dim dir As New DirectoryInfo(SER_FLDR + "\" & com.com)
+            Dim dir As New DirectoryInfo(SER_FLDR + "\" & ComboBoxselect.com)
 
 
             '検索する文字列をテキストボックスから取得する
@@ -93,8 +91,7 @@ Public Class Form1
 
         ListView1.Items.Clear()
 
-        Dim cobo As New ComboBoxselect
-        cobo.com = ComboBox1.SelectedItem
+        ComboBoxselect.com = ComboBox1.SelectedItem
         TextBox1.Focus()
 
     End Sub
